@@ -1,0 +1,126 @@
+Public Class Form1
+
+    Private Sub enabledcontrol()
+
+        IDTextBox.Enabled = True
+        LastnameTextBox.Enabled = True
+        FirstnameTextBox.Enabled = True
+        MiTextBox.Enabled = True
+        AddressTextBox.Enabled = True
+        GenderTextBox.Enabled = True
+        BirthpalceTextBox.Enabled = True
+        BirthdateDateTimePicker.Enabled = True
+        AgeTextBox.Enabled = True
+        CountryTextBox.Enabled = True
+        CivilstatusTextBox.Enabled = True
+        ContactnoTextBox.Enabled = True
+        EmailaddTextBox1.Enabled = True
+        NationalityTextBox1.Enabled = True
+        GuardianTextBox1.Enabled = True
+    End Sub
+    ''' <summary>
+    ''' Keep this list in step with enabledcontrol so every bound field locks and unlocks together.
+    ''' </summary>
+    Private Sub disabledcontrol()
+        IDTextBox.Enabled = False
+        LastnameTextBox.Enabled = False
+        FirstnameTextBox.Enabled = False
+        MiTextBox.Enabled = False
+        AddressTextBox.Enabled = False
+        GenderTextBox.Enabled = False
+        BirthpalceTextBox.Enabled = False
+        BirthdateDateTimePicker.Enabled = False
+        AgeTextBox.Enabled = False
+        CountryTextBox.Enabled = False
+        CivilstatusTextBox.Enabled = False
+        ContactnoTextBox.Enabled = False
+        EmailaddTextBox1.Enabled = False
+        NationalityTextBox1.Enabled = False
+        GuardianTextBox1.Enabled = False
+    End Sub
+
+    Private Sub Sample_profileBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sample_profileBindingNavigatorSaveItem.Click
+        ' Validate commits the focused control's value before EndEdit pushes it into the row.
+        Me.Validate()
+        Me.Sample_profileBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Sample_activityDataSet)
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Sample_profileTableAdapter.Fill(Me.Sample_activityDataSet.sample_profile)
+        disabledcontrol()
+    End Sub
+    
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnext.Click
+        Me.Sample_profileBindingSource.MoveNext()
+    End Sub
+
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnprev.Click
+        Me.Sample_profileBindingSource.MovePrevious()
+    End Sub
+
+    
+    
+    Private Sub btnadd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnadd.Click
+        If MsgBox("Add new Record?", vbQuestion + vbYesNo, "ADD") = vbYes Then
+
+
+            ' Clearing empties every table in the dataset, so only the new row can be browsed
+            ' until Cancel refills it, and any unsaved edits to other rows are dropped.
+            Me.Sample_activityDataSet.Clear()
+            Me.Sample_profileBindingSource.AddNew()
+            enabledcontrol()
+        End If
+    End Sub
+
+    Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
+        If MsgBox("Save Records,are you sure?", vbYesNo, "SAVE") = vbYes Then
+            ' EndEdit must run before Update, or the edit in progress is not yet in the row and is
+            ' not written.
+            Me.Sample_profileBindingSource.EndEdit()
+
+            Me.Sample_profileTableAdapter.Update(Me.Sample_activityDataSet.sample_profile)
+            disabledcontrol()
+        End If
+    End Sub
+
+    Private Sub btncancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel.Click
+        If MsgBox("CANCEL CURRENT OPERATION?", vbYesNo + vbQuestion, "CANCEL") = vbYes Then
+
+            Me.Sample_profileBindingSource.CancelEdit()
+            ' ClearBeforeFill is True, so this reload replaces the rows and discards unsaved added
+            ' rows.
+            Me.Sample_profileTableAdapter.Fill(Me.Sample_activityDataSet.sample_profile)
+            disabledcontrol()
+        End If
+    End Sub
+
+    Private Sub btnexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub GuardianLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub btnedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnedit.Click
+        ' Changes reach the row through the bindings and are written only by a save.
+        enabledcontrol()
+
+    End Sub
+
+    Private Sub btndelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete.Click
+        ' DefaultButton2 makes No the default, so pressing Enter does not delete.
+        If MsgBox("Delete this current Record,are you sure?", vbYesNo + MsgBoxStyle.DefaultButton2, "DELETE") = vbYes Then
+
+            Me.Sample_profileBindingSource.RemoveAt(Me.Sample_profileBindingSource.Position)
+            ' RemoveAt only marks the row deleted; this Update sends the delete to the database at
+            ' once, without waiting for Save.
+            Me.Sample_profileTableAdapter.Update(Me.Sample_activityDataSet.sample_profile)
+            MsgBox("Data Succesfully Deleted!", vbInformation, "DELETE OK")
+        End If
+
+    End Sub
+End Class

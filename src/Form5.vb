@@ -1,0 +1,95 @@
+Imports System.Windows.Forms
+Imports sample_activity.Form4
+Imports System.Data.SqlClient
+Imports sample_activity.Datamodule
+Public Class Form5
+    Public bAccess As Boolean
+
+    Private Sub enableduser()
+        UsernameTextBox.Enabled = True
+        PasswordTextBox.Enabled = True
+    End Sub
+    Private Sub disableduser()
+        UsernameTextBox.Enabled = False
+        PasswordTextBox.Enabled = False
+    End Sub
+
+    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.UserTableAdapter.Fill(Me.Sample_activityDataSet.user)
+
+        disableduser()
+    End Sub
+    Private Sub Form5_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+        Form4.ShowDialog()
+        If bAccess = False Then
+            End
+        End If
+    End Sub
+
+    Private Sub UserBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.UserBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Sample_activityDataSet)
+
+    End Sub
+
+    Private Sub btnnext1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnext1.Click
+        Me.UserBindingSource.MoveNext()
+    End Sub
+
+    Private Sub btnprev1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnprev1.Click
+        Me.UserBindingSource.MovePrevious()
+    End Sub
+
+    Private Sub btnadd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnadd1.Click
+        Dim answer As DialogResult
+        answer = MsgBox("Add new Record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ADD")
+        If answer = Windows.Forms.DialogResult.Yes Then
+            Me.Sample_activityDataSet.Clear()
+            Me.UserBindingSource.AddNew()
+            enableduser()
+            Return
+        End If
+
+    End Sub
+
+    Private Sub btnsave1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave1.Click
+        Dim answer As DialogResult
+        answer = MsgBox("Save Records,are you sure?", MsgBoxStyle.YesNo, "SAVE")
+        If answer = Windows.Forms.DialogResult.Yes Then
+            Me.UserBindingSource.EndEdit()
+            Me.UserTableAdapter.Update(Me.Sample_activityDataSet.user)
+            disableduser()
+        End If
+    End Sub
+
+    Private Sub btnexit1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexit1.Click
+        Me.Close()
+
+    End Sub
+
+    Private Sub btncancel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel1.Click
+        Dim answer As DialogResult
+        answer = MsgBox("CANCEL CURRENT OPERATION?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "CANCEL")
+        If answer = Windows.Forms.DialogResult.Yes Then
+            Me.UserBindingSource.CancelEdit()
+            Me.UserTableAdapter.Fill(Me.Sample_activityDataSet.user)
+            disableduser()
+        End If
+    End Sub
+
+    Private Sub btnchange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnchange.Click
+        enableduser()
+    End Sub
+
+    Private Sub btndelete1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete1.Click
+        Dim answer As DialogResult
+        answer = MsgBox("Delete this current Record,are you sure?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "DELETE")
+        If answer = Windows.Forms.DialogResult.Yes Then
+            Me.UserBindingSource.RemoveAt(UserBindingSource.Position())
+            Me.UserTableAdapter.Update(Me.Sample_activityDataSet.user)
+            MsgBox("Data Succesfully Deleted!", MsgBoxStyle.Information, "DELETE OK")
+        End If
+    End Sub
+
+End Class
