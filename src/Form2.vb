@@ -11,7 +11,7 @@ Public Class Form2
         For Each rw In Sample_activityDataSet.user
             If rw.Item("username") = txtusername.Text Then
                 If rw.Item("password") = txtpassword.Text Then
-                    Me.Hide()
+                    LoggedIn()
                 Else
                     MsgBox("Access is Denied!", MsgBoxStyle.Critical, "Incorrect UserName/Password")
                 End If
@@ -19,6 +19,16 @@ Public Class Form2
         Next
        
        
+    End Sub
+
+    ' Form4 reuses this check before ACCOUNT SETTING and overrides what a match does.
+    Protected Overridable Sub LoggedIn()
+        Me.Hide()
+        Form3.Show()
+    End Sub
+
+    Private Sub btncancl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancl.Click
+        Me.Close()
     End Sub
 
     Private Sub txtpassword_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
