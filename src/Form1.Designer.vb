@@ -652,7 +652,7 @@ Partial Class Form1
         '
         'NationalityTextBox1
         '
-        Me.NationalityTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Sample_profileBindingSource, "guardian", True))
+        Me.NationalityTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Sample_profileBindingSource, "nationality", True))
         Me.NationalityTextBox1.Font = New System.Drawing.Font("Papyrus", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NationalityTextBox1.Location = New System.Drawing.Point(145, 491)
         Me.NationalityTextBox1.Name = "NationalityTextBox1"

@@ -3,7 +3,7 @@ Imports System
 Public Class Form7
 
     Private Sub btnbackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbackup.Click
-        If MsgBox("Restore database backup, are you sure?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Restore") = MsgBoxResult.Yes Then
+        If MsgBox("Back up database, are you sure?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Back Up") = MsgBoxResult.Yes Then
             ' Overwrites any earlier backup on that drive. The relative source resolves against
             ' the current directory; drive text must end in "\".
             My.Computer.FileSystem.CopyFile("sample_activity.mdb", cbselect1.Text + "sample_activitybackup.mdb", True)
