@@ -1,0 +1,97 @@
+''' <summary>PROFILE (Form1): its buttons, through the table adapter, to the database file.</summary>
+Public Class ProfileTests
+    Inherits ProgramTest
+
+    Private Function OpenProfile() As Form1
+        OpenMenu().btnprofile.PerformClick()
+        Pump()
+        Return Forms.Form1
+    End Function
+
+    <Fact>
+    Public Sub AddThenSaveWritesTheRecordWithNationalityAndGuardian()
+        Dim profile As Form1 = OpenProfile()
+        Answer(Sub() profile.btnadd.PerformClick(), Yes)
+        Type(profile.LastnameTextBox, "Cruz")
+        Type(profile.NationalityTextBox1, "Filipino")
+        Type(profile.GuardianTextBox1, "Maria")
+        Assert.Equal({"SAVE"}, Answer(Sub() profile.btnsave.PerformClick(), Yes))
+        Assert.Equal("Filipino", Query("SELECT nationality FROM [sample profile] WHERE lastname = ?", "Cruz"))
+        Assert.Equal("Maria", Query("SELECT guardian FROM [sample profile] WHERE lastname = ?", "Cruz"))
+    End Sub
+
+    <Fact>
+    Public Sub AddedRecordCanBeEditedAndDeletedWithoutReopening()
+        Dim profile As Form1 = OpenProfile()
+        Answer(Sub() profile.btnadd.PerformClick(), Yes)
+        Type(profile.LastnameTextBox, "Cruz")
+        Answer(Sub() profile.btnsave.PerformClick(), Yes)
+        profile.btnedit.PerformClick()
+        Type(profile.LastnameTextBox, "Santos")
+        Answer(Sub() profile.btnsave.PerformClick(), Yes)
+        Assert.Equal(0L, CountProfiles("Cruz"))
+        Assert.Equal(1L, CountProfiles("Santos"))
+        Answer(Sub() profile.btndelete.PerformClick(), Yes, Ok)
+        Assert.Equal(0L, CLng(Query("SELECT COUNT(*) FROM [sample profile]")))
+    End Sub
+
+    <Fact>
+    Public Sub EditThenSaveChangesTheRecord()
+        AddProfile("Cruz")
+        Dim profile As Form1 = OpenProfile()
+        profile.btnedit.PerformClick()
+        Assert.True(profile.LastnameTextBox.Enabled)
+        Type(profile.LastnameTextBox, "Santos")
+        Answer(Sub() profile.btnsave.PerformClick(), Yes)
+        Assert.Equal(0L, CountProfiles("Cruz"))
+        Assert.Equal(1L, CountProfiles("Santos"))
+        Assert.False(profile.LastnameTextBox.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheRecordAtOnce()
+        AddProfile("Cruz")
+        AddProfile("Santos")
+        Dim profile As Form1 = OpenProfile()
+        profile.btnnext.PerformClick()
+        Assert.Equal({"DELETE", "DELETE OK"}, Answer(Sub() profile.btndelete.PerformClick(), Yes, Ok))
+        Assert.Equal(1L, CountProfiles("Cruz"))
+        Assert.Equal(0L, CountProfiles("Santos"))
+    End Sub
+
+    <Fact>
+    Public Sub AnsweringNoChangesNothing()
+        AddProfile("Cruz")
+        Dim profile As Form1 = OpenProfile()
+        profile.btnedit.PerformClick()
+        Type(profile.LastnameTextBox, "Santos")
+        Answer(Sub() profile.btnsave.PerformClick(), AddressOf Refuse)
+        Answer(Sub() profile.btndelete.PerformClick(), AddressOf Refuse)
+        Assert.Equal(1L, CountProfiles("Cruz"))
+    End Sub
+
+    Private Shared Sub Refuse(ByVal box As Form)
+        box.DialogResult = DialogResult.No
+    End Sub
+
+    <Fact>
+    Public Sub CancelBringsBackTheSavedRecords()
+        AddProfile("Cruz")
+        Dim profile As Form1 = OpenProfile()
+        Answer(Sub() profile.btnadd.PerformClick(), Yes)
+        Type(profile.LastnameTextBox, "Santos")
+        Answer(Sub() profile.btncancel.PerformClick(), Yes)
+        Assert.Equal(1, profile.Sample_profileBindingSource.Count)
+        Assert.Equal("Cruz", profile.LastnameTextBox.Text)
+        Assert.Equal(0L, CountProfiles("Santos"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveDataOnTheToolbarWritesAnEdit()
+        AddProfile("Cruz")
+        Dim profile As Form1 = OpenProfile()
+        Type(profile.LastnameTextBox, "Santos")
+        profile.Sample_profileBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(1L, CountProfiles("Santos"))
+    End Sub
+End Class
