@@ -10,19 +10,15 @@ Public Class AccountTests
     Public Sub AddThenSaveWritesAnAccountThatCanLogIn()
         Dim account As Form5 = OpenAccountSetting()
         Assert.True(account.Visible)
-        Assert.True(account.bAccess)
         Answer(Sub() account.btnadd1.PerformClick(), Yes)
         Type(account.UsernameTextBox, "guest")
         Type(account.PasswordTextBox, "secret")
         Answer(Sub() account.btnsave1.PerformClick(), Yes)
         Assert.Equal("secret", PasswordOf("guest"))
 
-        Dim loginForm As New Form2
-        loginForm.Show()
-        Pump()
-        LogIn("guest", "secret")(loginForm)
-        Assert.False(loginForm.Visible)
-        loginForm.Dispose()
+        account.btnexit1.PerformClick()
+        Answer(Sub() Forms.Form3.btnaccount.PerformClick(), PassForm4("guest", "secret"))
+        Assert.True(Granted)
     End Sub
 
     <Fact>
@@ -67,7 +63,7 @@ Public Class AccountTests
                 deniedWhileOpen = Not Forms.Form5.bAccess
             End Sub
         ' The right account is given last, so that Form5 does not end the test run.
-        Dim titles = Answer(Sub() menu.btnaccount.PerformClick(), LogIn("admin", "wrong"), checkDenied, PassForm4)
+        Dim titles = Answer(Sub() menu.btnaccount.PerformClick(), LogIn("admin", "wrong"), checkDenied, PassForm4())
         Assert.Equal({"LOG-IN FORM", "Incorrect UserName/Password", "LOG-IN FORM"}, titles)
         Assert.True(deniedWhileOpen)
         Assert.True(Granted)

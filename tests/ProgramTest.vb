@@ -131,25 +131,25 @@ Public MustInherit Class ProgramTest
         Return Forms.Form3
     End Function
 
-    ''' <summary>Whether the last PassForm4 reply was granted access by Form4 itself.</summary>
+    ''' <summary>Whether Form4 itself granted access to the last PassForm4 reply.</summary>
     Protected Shared Granted As Boolean
 
     ''' <summary>
-    ''' Logs in on Form4 with the shipped account. Form5 ends the program, and with it the test run,
-    ''' when Form4 closes without granting access: so Granted records what Form4 did, and access
-    ''' is then given here.
+    ''' Logs in on Form4. Form5 ends the program, and with it the test run, when Form4 closes
+    ''' without granting access: so Granted records what Form4 did, and access is then given here.
     ''' </summary>
-    Protected Shared ReadOnly PassForm4 As Action(Of Form) =
-        Sub(f)
-            LogIn("admin", "admin")(f)
-            Granted = Forms.Form5.bAccess
-            Forms.Form5.bAccess = True
-        End Sub
+    Protected Shared Function PassForm4(Optional ByVal username As String = "admin", Optional ByVal password As String = "admin") As Action(Of Form)
+        Return Sub(f)
+                   LogIn(username, password)(f)
+                   Granted = Forms.Form5.bAccess
+                   Forms.Form5.bAccess = True
+               End Sub
+    End Function
 
     ''' <summary>Opens ACCOUNT SETTING from the main menu, passing Form4 with the shipped account.</summary>
     Protected Shared Function OpenAccountSetting() As Form5
         Dim menu As Form3 = OpenMenu()
-        Assert.Equal({"LOG-IN FORM"}, Answer(Sub() menu.btnaccount.PerformClick(), PassForm4))
+        Assert.Equal({"LOG-IN FORM"}, Answer(Sub() menu.btnaccount.PerformClick(), PassForm4()))
         Assert.True(Granted)
         Return Forms.Form5
     End Function
