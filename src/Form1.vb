@@ -48,6 +48,13 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The designer turns formatting on for every binding, but Mono's Binding constructor drops
+        ' that argument: an empty birth date would then throw and an empty age show the last value.
+        For Each box As Control In Me.Controls
+            For Each field As Binding In box.DataBindings
+                field.FormattingEnabled = True
+            Next
+        Next
         Me.Sample_profileTableAdapter.Fill(Me.Sample_activityDataSet.sample_profile)
         disabledcontrol()
     End Sub

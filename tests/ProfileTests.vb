@@ -36,6 +36,20 @@ Public Class ProfileTests
     End Sub
 
     <Fact>
+    Public Sub RecordsWithAndWithoutBirthDateAndAgeCanBeBrowsed()
+        Query("INSERT INTO [sample profile] (lastname, birthdate, age) VALUES (?, ?, ?)", "Cruz", #1/2/1990#, 30)
+        AddProfile("Santos")
+        Dim profile As Form1 = OpenProfile()
+        Assert.Equal("30", profile.AgeTextBox.Text)
+        Assert.Equal(#1/2/1990#, profile.BirthdateDateTimePicker.Value)
+        profile.btnnext.PerformClick()
+        Assert.Equal("Santos", profile.LastnameTextBox.Text)
+        Assert.Equal("", profile.AgeTextBox.Text)
+        profile.btnprev.PerformClick()
+        Assert.Equal("Cruz", profile.LastnameTextBox.Text)
+    End Sub
+
+    <Fact>
     Public Sub EditThenSaveChangesTheRecord()
         AddProfile("Cruz")
         Dim profile As Form1 = OpenProfile()

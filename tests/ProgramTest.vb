@@ -55,7 +55,7 @@ Public MustInherit Class ProgramTest
     End Function
 
     Protected Sub AddProfile(ByVal lastname As String)
-        Query("INSERT INTO [sample profile] (lastname, birthdate) VALUES (?, ?)", lastname, #1/2/1990#)
+        Query("INSERT INTO [sample profile] (lastname) VALUES (?)", lastname)
     End Sub
 
     ''' <summary>Lets the forms handle their pending messages (Shown, layout).</summary>
