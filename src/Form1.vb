@@ -40,8 +40,9 @@ Public Class Form1
     End Sub
 
     Private Sub Sample_profileBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sample_profileBindingNavigatorSaveItem.Click
-        ' Validate commits the focused control's value before EndEdit pushes it into the row.
-        Me.Validate()
+        ' ValidateChildren commits the focused control's value before EndEdit pushes it into the row
+        ' (Mono leaves Validate unimplemented).
+        Me.ValidateChildren()
         Me.Sample_profileBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Sample_activityDataSet)
 

@@ -27,7 +27,7 @@ Public Class Form5
     End Sub
 
     Private Sub UserBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserBindingNavigatorSaveItem.Click
-        Me.Validate()
+        Me.ValidateChildren()
         Me.UserBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Sample_activityDataSet)
 

@@ -33,6 +33,15 @@ Public Class AccountTests
     End Sub
 
     <Fact>
+    Public Sub SaveDataOnTheToolbarWritesAnEdit()
+        Dim account As Form5 = OpenAccountSetting()
+        account.btnchange.PerformClick()
+        account.PasswordTextBox.Text = "changed"
+        account.UserBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("changed", PasswordOf("admin"))
+    End Sub
+
+    <Fact>
     Public Sub DeleteRemovesTheAccount()
         Query("INSERT INTO [user] (username, password) VALUES (?, ?)", "guest", "secret")
         Dim account As Form5 = OpenAccountSetting()

@@ -104,7 +104,8 @@ Public Class ProfileTests
     Public Sub SaveDataOnTheToolbarWritesAnEdit()
         AddProfile("Cruz")
         Dim profile As Form1 = OpenProfile()
-        Type(profile.LastnameTextBox, "Santos")
+        profile.btnedit.PerformClick()
+        profile.LastnameTextBox.Text = "Santos"
         profile.Sample_profileBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(1L, CountProfiles("Santos"))
     End Sub
