@@ -40,9 +40,14 @@ Public Class Form1
     End Sub
 
     Private Sub Sample_profileBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sample_profileBindingNavigatorSaveItem.Click
-        ' ValidateChildren commits the focused control's value before EndEdit pushes it into the row
-        ' (Mono leaves Validate unimplemented).
-        Me.ValidateChildren()
+        ' Validate commits the focused control's value before EndEdit pushes it into the row. Mono
+        ' leaves Validate unimplemented, so the focused control's bindings are written here.
+        Me.Validate()
+        If Me.ActiveControl IsNot Nothing Then
+            For Each field As Binding In Me.ActiveControl.DataBindings
+                field.WriteValue()
+            Next
+        End If
         Me.Sample_profileBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Sample_activityDataSet)
 

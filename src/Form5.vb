@@ -27,7 +27,12 @@ Public Class Form5
     End Sub
 
     Private Sub UserBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserBindingNavigatorSaveItem.Click
-        Me.ValidateChildren()
+        Me.Validate()
+        If Me.ActiveControl IsNot Nothing Then
+            For Each field As Binding In Me.ActiveControl.DataBindings
+                field.WriteValue()
+            Next
+        End If
         Me.UserBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Sample_activityDataSet)
 

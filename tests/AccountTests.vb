@@ -36,6 +36,7 @@ Public Class AccountTests
     Public Sub SaveDataOnTheToolbarWritesAnEdit()
         Dim account As Form5 = OpenAccountSetting()
         account.btnchange.PerformClick()
+        account.PasswordTextBox.Select()
         account.PasswordTextBox.Text = "changed"
         account.UserBindingNavigatorSaveItem.PerformClick()
         Assert.Equal("changed", PasswordOf("admin"))

@@ -105,6 +105,7 @@ Public Class ProfileTests
         AddProfile("Cruz")
         Dim profile As Form1 = OpenProfile()
         profile.btnedit.PerformClick()
+        profile.LastnameTextBox.Select()
         profile.LastnameTextBox.Text = "Santos"
         profile.Sample_profileBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(1L, CountProfiles("Santos"))
