@@ -1724,25 +1724,15 @@ Namespace sample_activityDataSetTableAdapters
             If (dataSet.HasChanges = false) Then
                 Return 0
             End If
-            Dim backupDataSet As Global.System.Data.DataSet = Nothing
-            If Me.BackupDataSetBeforeUpdate Then
-                backupDataSet = dataSet.Copy
-            End If
             Dim result As Integer = 0
-            Try 
-                If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
-                    result = (result + Me.UpdateRows(dataSet, Global.System.Data.DataViewRowState.ModifiedCurrent))
-                    result = (result + Me.UpdateRows(dataSet, Global.System.Data.DataViewRowState.Added))
-                Else
-                    result = (result + Me.UpdateRows(dataSet, Global.System.Data.DataViewRowState.Added))
-                    result = (result + Me.UpdateRows(dataSet, Global.System.Data.DataViewRowState.ModifiedCurrent))
-                End If
-                result = (result + Me.UpdateRows(dataSet, Global.System.Data.DataViewRowState.Deleted))
-            Catch When (Not (backupDataSet) Is Nothing)
-                dataSet.Clear
-                dataSet.Merge(backupDataSet)
-                Throw
-            End Try
+            If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
+                result = (result + Me.UpdateRows(dataSet, Global.System.Data.DataViewRowState.ModifiedCurrent))
+                result = (result + Me.UpdateRows(dataSet, Global.System.Data.DataViewRowState.Added))
+            Else
+                result = (result + Me.UpdateRows(dataSet, Global.System.Data.DataViewRowState.Added))
+                result = (result + Me.UpdateRows(dataSet, Global.System.Data.DataViewRowState.ModifiedCurrent))
+            End If
+            result = (result + Me.UpdateRows(dataSet, Global.System.Data.DataViewRowState.Deleted))
             Return result
         End Function
         

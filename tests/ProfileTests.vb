@@ -79,13 +79,9 @@ Public Class ProfileTests
         Dim profile As Form1 = OpenProfile()
         profile.btnedit.PerformClick()
         Type(profile.LastnameTextBox, "Santos")
-        Answer(Sub() profile.btnsave.PerformClick(), AddressOf Refuse)
-        Answer(Sub() profile.btndelete.PerformClick(), AddressOf Refuse)
+        Answer(Sub() profile.btnsave.PerformClick(), No)
+        Answer(Sub() profile.btndelete.PerformClick(), No)
         Assert.Equal(1L, CountProfiles("Cruz"))
-    End Sub
-
-    Private Shared Sub Refuse(ByVal box As Form)
-        box.DialogResult = DialogResult.No
     End Sub
 
     <Fact>

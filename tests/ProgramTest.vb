@@ -75,6 +75,7 @@ Public MustInherit Class ProgramTest
     End Sub
 
     Protected Shared ReadOnly Yes As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
+    Protected Shared ReadOnly No As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.No
     Protected Shared ReadOnly Ok As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
 
     ''' <summary>Fills in and confirms a log-in window (Form2, or Form4 before ACCOUNT SETTING).</summary>
