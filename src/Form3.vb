@@ -25,7 +25,10 @@ Public Class Form3
     End Sub
 
     Private Sub Form3_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        ' Form2, the main form, is only hidden after the log-in: closing it ends the program.
-        Form2.Close()
+        ' Close every form still open, since Mono's finalizers of forms left undisposed can crash the
+        ' program as it ends; Form2, the main form, is only hidden after the log-in: closing it ends it.
+        For Each openForm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If openForm IsNot Me Then openForm.Close()
+        Next
     End Sub
 End Class

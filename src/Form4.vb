@@ -8,4 +8,10 @@ Public Class Form4
         Form5.bAccess = True
         Me.Close()
     End Sub
+
+    ' Form5 shows this dialog modally, which only hides it: dispose it, or Mono finalizes it at the
+    ' end with an owner already disposed.
+    Private Sub Form4_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        Me.Dispose()
+    End Sub
 End Class

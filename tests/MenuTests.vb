@@ -67,11 +67,15 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub ExitOnTheMenuEndsTheProgram()
+    Public Sub ExitOnTheMenuEndsTheProgramAndClosesTheFormsLeftOpen()
         Dim loginForm As Form2 = Forms.Form2
         Dim menu As Form3 = OpenMenu()
+        menu.btnprofile.PerformClick()
+        Pump()
+        Dim profile As Form1 = Forms.Form1
         menu.btnexit.PerformClick()
         Assert.True(menu.IsDisposed)
+        Assert.True(profile.IsDisposed)
         Assert.True(loginForm.IsDisposed)
     End Sub
 End Class

@@ -25,8 +25,6 @@ Public MustInherit Class ProgramTest
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
-        ' Form4 is hidden, not disposed, when it closes; its finalizer would reach its disposed owner.
-        Forms.Form4.Dispose()
         Environment.CurrentDirectory = Output
         Directory.Delete(Folder, True)
     End Sub
@@ -150,8 +148,10 @@ Public MustInherit Class ProgramTest
     ''' <summary>Opens ACCOUNT SETTING from the main menu, passing Form4 with the shipped account.</summary>
     Protected Shared Function OpenAccountSetting() As Form5
         Dim menu As Form3 = OpenMenu()
+        Dim dialog As Form4 = Forms.Form4
         Assert.Equal({"LOG-IN FORM"}, Answer(Sub() menu.btnaccount.PerformClick(), PassForm4()))
         Assert.True(Granted)
+        Assert.True(dialog.IsDisposed)
         Return Forms.Form5
     End Function
 End Class
