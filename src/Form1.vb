@@ -95,6 +95,8 @@ Public Class Form1
             Me.Sample_profileBindingSource.EndEdit()
 
             Me.Sample_profileTableAdapter.Update(Me.Sample_activityDataSet.sample_profile)
+            ' Show the ID that the database gave a new row: the boxes do not pick it up by themselves.
+            Me.Sample_profileBindingSource.ResetBindings(False)
             disabledcontrol()
         End If
     End Sub

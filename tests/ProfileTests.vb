@@ -9,7 +9,7 @@ Public Class ProfileTests
     End Function
 
     <Fact>
-    Public Sub AddThenSaveWritesTheRecordWithNationalityAndGuardian()
+    Public Sub AddThenSaveWritesTheRecordWithNationalityAndGuardianAndShowsItsId()
         Dim profile As Form1 = OpenProfile()
         Answer(Sub() profile.btnadd.PerformClick(), Yes)
         Type(profile.LastnameTextBox, "Cruz")
@@ -18,6 +18,7 @@ Public Class ProfileTests
         Assert.Equal({"SAVE"}, Answer(Sub() profile.btnsave.PerformClick(), Yes))
         Assert.Equal("Filipino", Query("SELECT nationality FROM [sample profile] WHERE lastname = ?", "Cruz"))
         Assert.Equal("Maria", Query("SELECT guardian FROM [sample profile] WHERE lastname = ?", "Cruz"))
+        Assert.Equal(Query("SELECT ID FROM [sample profile] WHERE lastname = ?", "Cruz").ToString(), profile.IDTextBox.Text)
     End Sub
 
     <Fact>
