@@ -11,7 +11,7 @@ Public Class Form4
 
     ' Form5 shows this dialog modally, which only hides it: dispose it, or Mono finalizes it at the
     ' end with an owner already disposed.
-    Private Sub Form4_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Form4_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Me.Dispose()
     End Sub
 End Class
