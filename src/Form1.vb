@@ -56,11 +56,14 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The designer turns formatting on for every binding, but Mono's Binding constructor drops
         ' that argument: an empty birth date would then throw and an empty age show the last value.
+        ' Mono cannot parse an empty age either, which .NET writes as no value: the box would fail
+        ' validation, keep the focus and stop the form from closing, so it is written as no value here.
         For Each box As Control In Me.Controls
             For Each field As Binding In box.DataBindings
                 field.FormattingEnabled = True
             Next
         Next
+        AddHandler AgeTextBox.DataBindings("Text").Parse, Sub(box, age) If age.Value = "" Then age.Value = DBNull.Value
         Me.Sample_profileTableAdapter.Fill(Me.Sample_activityDataSet.sample_profile)
         disabledcontrol()
     End Sub

@@ -22,6 +22,18 @@ Public Class ProfileTests
     End Sub
 
     <Fact>
+    Public Sub AddWithAnEmptyAgeSavesNoAgeAndExitThenClosesTheForm()
+        Dim profile As Form1 = OpenProfile()
+        Answer(Sub() profile.btnadd.PerformClick(), Yes)
+        Type(profile.LastnameTextBox, "Cruz")
+        Type(profile.AgeTextBox, "")
+        Answer(Sub() profile.btnsave.PerformClick(), Yes)
+        Assert.Equal(1L, CLng(Query("SELECT COUNT(*) FROM [sample profile] WHERE lastname = ? AND age IS NULL", "Cruz")))
+        profile.btnexit.PerformClick()
+        Assert.True(profile.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub AddedRecordCanBeEditedAndDeletedWithoutReopening()
         Dim profile As Form1 = OpenProfile()
         Answer(Sub() profile.btnadd.PerformClick(), Yes)
