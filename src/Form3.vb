@@ -27,8 +27,8 @@ Public Class Form3
     Private Sub Form3_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' Close every form still open, since Mono's finalizers of forms left undisposed can crash the
         ' program as it ends; Form2, the main form, is only hidden after the log-in: closing it ends it.
-        ' Mono validates every box on Close and cancels it when one fails, as an empty age does, so the
-        ' form is disposed as well.
+        ' Mono validates every box on Close and cancels it when one fails, as an age that is not a
+        ' number does, so the form is disposed as well.
         For Each openForm As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If openForm IsNot Me Then openForm.Close() : openForm.Dispose()
         Next

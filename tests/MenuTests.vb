@@ -67,13 +67,14 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub ExitOnTheMenuEndsTheProgramAndClosesTheFormsLeftOpenEvenWithAnEmptyAge()
+    Public Sub ExitOnTheMenuEndsTheProgramAndClosesTheFormsLeftOpenEvenWithAnAgeThatIsNotANumber()
         Dim loginForm As Form2 = Forms.Form2
         Dim menu As Form3 = OpenMenu()
         menu.btnprofile.PerformClick()
         Pump()
         Dim profile As Form1 = Forms.Form1
         Answer(Sub() profile.btnadd.PerformClick(), Yes)
+        Type(profile.AgeTextBox, "abc")
         menu.btnexit.PerformClick()
         Assert.True(menu.IsDisposed)
         Assert.True(profile.IsDisposed)
