@@ -63,7 +63,7 @@ Public Class Form1
                 field.FormattingEnabled = True
             Next
         Next
-        AddHandler AgeTextBox.DataBindings("Text").Parse, Sub(box, age) If age.Value = "" Then age.Value = DBNull.Value
+        AddHandler AgeTextBox.DataBindings("Text").Parse, Sub(field, age) If age.Value = "" Then age.Value = DBNull.Value
         Me.Sample_profileTableAdapter.Fill(Me.Sample_activityDataSet.sample_profile)
         disabledcontrol()
     End Sub
