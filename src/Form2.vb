@@ -8,15 +8,20 @@ Public Class Form2
     Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
 
         Dim rw As DataRow
+        Dim known As Boolean
+        ' ToString reads an account saved with no username or password as empty, not as DBNull,
+        ' which cannot be compared.
         For Each rw In Sample_activityDataSet.user
-            If rw.Item("username") = txtusername.Text Then
-                If rw.Item("password") = txtpassword.Text Then
+            If rw.Item("username").ToString() = txtusername.Text Then
+                known = True
+                If rw.Item("password").ToString() = txtpassword.Text Then
                     LoggedIn()
                 Else
                     MsgBox("Access is Denied!", MsgBoxStyle.Critical, "Incorrect UserName/Password")
                 End If
             End If
         Next
+        If Not known Then MsgBox("Access is Denied!", MsgBoxStyle.Critical, "Incorrect UserName/Password")
        
        
     End Sub

@@ -24,13 +24,26 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub WrongPasswordIsDeniedAndTheMenuStaysClosed()
+    Public Sub WrongPasswordOrUnknownUserIsDeniedAndTheMenuStaysClosed()
         Dim loginForm As Form2 = Forms.Form2
         loginForm.Show()
         Pump()
         Assert.Equal({"Incorrect UserName/Password"}, Answer(Sub() LogIn("admin", "wrong")(loginForm), Ok))
+        Assert.Equal({"Incorrect UserName/Password"}, Answer(Sub() LogIn("nobody", "admin")(loginForm), Ok))
+        Assert.Equal({"Incorrect UserName/Password"}, Answer(Sub() LogIn("", "")(loginForm), Ok))
         Assert.True(loginForm.Visible)
         Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is Form3)
+    End Sub
+
+    <Fact>
+    Public Sub AccountsSavedWithoutUsernameOrPasswordStopNoLogIn()
+        Query("INSERT INTO [user] (password) VALUES (?)", "secret")
+        Query("INSERT INTO [user] (username) VALUES (?)", "guest")
+        Dim loginForm As Form2 = Forms.Form2
+        loginForm.Show()
+        Pump()
+        LogIn("guest", "")(loginForm)
+        Assert.False(loginForm.Visible)
     End Sub
 
     <Fact>
