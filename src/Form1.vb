@@ -130,8 +130,9 @@ Public Class Form1
     End Sub
 
     Private Sub btndelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete.Click
-        ' DefaultButton2 makes No the default, so pressing Enter does not delete.
-        If MsgBox("Delete this current Record,are you sure?", vbYesNo + MsgBoxStyle.DefaultButton2, "DELETE") = vbYes Then
+        ' DefaultButton2 makes No the default, so pressing Enter does not delete. With no record,
+        ' Position is -1 and there is nothing to delete.
+        If MsgBox("Delete this current Record,are you sure?", vbYesNo + MsgBoxStyle.DefaultButton2, "DELETE") = vbYes AndAlso Me.Sample_profileBindingSource.Position >= 0 Then
 
             Me.Sample_profileBindingSource.RemoveAt(Me.Sample_profileBindingSource.Position)
             ' RemoveAt only marks the row deleted; this Update sends the delete to the database at

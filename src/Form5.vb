@@ -90,7 +90,8 @@ Public Class Form5
     Private Sub btndelete1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete1.Click
         Dim answer As DialogResult
         answer = MsgBox("Delete this current Record,are you sure?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "DELETE")
-        If answer = Windows.Forms.DialogResult.Yes Then
+        ' With no account, Position is -1 and there is nothing to delete.
+        If answer = Windows.Forms.DialogResult.Yes AndAlso UserBindingSource.Position() >= 0 Then
             Me.UserBindingSource.RemoveAt(UserBindingSource.Position())
             Me.UserTableAdapter.Update(Me.Sample_activityDataSet.user)
             MsgBox("Data Succesfully Deleted!", MsgBoxStyle.Information, "DELETE OK")

@@ -43,13 +43,15 @@ Public Class AccountTests
     End Sub
 
     <Fact>
-    Public Sub DeleteRemovesTheAccount()
+    Public Sub DeleteRemovesTheAccountAndThenFindsNoneLeft()
         Query("INSERT INTO [user] (username, password) VALUES (?, ?)", "guest", "secret")
         Dim account As Form5 = OpenAccountSetting()
         account.btnnext1.PerformClick()
         Assert.Equal({"DELETE", "DELETE OK"}, Answer(Sub() account.btndelete1.PerformClick(), Yes, Ok))
         Assert.Null(PasswordOf("guest"))
         Assert.Equal("admin", PasswordOf("admin"))
+        Answer(Sub() account.btndelete1.PerformClick(), Yes, Ok)
+        Assert.Equal({"DELETE"}, Answer(Sub() account.btndelete1.PerformClick(), Yes))
     End Sub
 
     <Fact>

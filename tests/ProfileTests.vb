@@ -34,7 +34,7 @@ Public Class ProfileTests
     End Sub
 
     <Fact>
-    Public Sub AddedRecordCanBeEditedAndDeletedWithoutReopening()
+    Public Sub AddedRecordCanBeEditedAndDeletedWithoutReopeningAndDeleteThenFindsNoneLeft()
         Dim profile As Form1 = OpenProfile()
         Answer(Sub() profile.btnadd.PerformClick(), Yes)
         Type(profile.LastnameTextBox, "Cruz")
@@ -46,6 +46,7 @@ Public Class ProfileTests
         Assert.Equal(1L, CountProfiles("Santos"))
         Answer(Sub() profile.btndelete.PerformClick(), Yes, Ok)
         Assert.Equal(0L, CLng(Query("SELECT COUNT(*) FROM [sample profile]")))
+        Assert.Equal({"DELETE"}, Answer(Sub() profile.btndelete.PerformClick(), Yes))
     End Sub
 
     <Fact>
