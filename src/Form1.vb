@@ -50,6 +50,10 @@ Public Class Form1
         End If
         Me.Sample_profileBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Sample_activityDataSet)
+        ' ADD cleared the other rows: reload them all, and stay on the saved row.
+        Dim saved As Object = Me.Sample_profileBindingSource.Current?("ID")
+        Me.Sample_profileTableAdapter.Fill(Me.Sample_activityDataSet.sample_profile)
+        Me.Sample_profileBindingSource.Position = Me.Sample_profileBindingSource.Find("ID", saved)
 
     End Sub
 
@@ -84,7 +88,7 @@ Public Class Form1
 
 
             ' Clearing empties every table in the dataset, so only the new row can be browsed
-            ' until Cancel refills it, and any unsaved edits to other rows are dropped.
+            ' until Save or Cancel refills it, and any unsaved edits to other rows are dropped.
             Me.Sample_activityDataSet.Clear()
             Me.Sample_profileBindingSource.AddNew()
             enabledcontrol()
@@ -98,6 +102,10 @@ Public Class Form1
             Me.Sample_profileBindingSource.EndEdit()
 
             Me.Sample_profileTableAdapter.Update(Me.Sample_activityDataSet.sample_profile)
+            ' ADD cleared the other rows: reload them all, and stay on the saved row.
+            Dim saved As Object = Me.Sample_profileBindingSource.Current?("ID")
+            Me.Sample_profileTableAdapter.Fill(Me.Sample_activityDataSet.sample_profile)
+            Me.Sample_profileBindingSource.Position = Me.Sample_profileBindingSource.Find("ID", saved)
             ' Show the ID that the database gave a new row: the boxes do not pick it up by themselves.
             Me.Sample_profileBindingSource.ResetBindings(False)
             disabledcontrol()

@@ -35,6 +35,10 @@ Public Class Form5
         End If
         Me.UserBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Sample_activityDataSet)
+        ' ADD cleared the other rows: reload them all, and stay on the saved row.
+        Dim saved As Object = Me.UserBindingSource.Current?("ID")
+        Me.UserTableAdapter.Fill(Me.Sample_activityDataSet.user)
+        Me.UserBindingSource.Position = Me.UserBindingSource.Find("ID", saved)
 
     End Sub
 
@@ -64,6 +68,10 @@ Public Class Form5
         If answer = Windows.Forms.DialogResult.Yes Then
             Me.UserBindingSource.EndEdit()
             Me.UserTableAdapter.Update(Me.Sample_activityDataSet.user)
+            ' ADD cleared the other rows: reload them all, and stay on the saved row.
+            Dim saved As Object = Me.UserBindingSource.Current?("ID")
+            Me.UserTableAdapter.Fill(Me.Sample_activityDataSet.user)
+            Me.UserBindingSource.Position = Me.UserBindingSource.Find("ID", saved)
             disableduser()
         End If
     End Sub

@@ -9,7 +9,8 @@ Public Class ProfileTests
     End Function
 
     <Fact>
-    Public Sub AddThenSaveWritesTheRecordWithNationalityAndGuardianAndShowsItsId()
+    Public Sub AddThenSaveWritesTheRecordWithNationalityAndGuardianAndShowsItAmongTheOthers()
+        AddProfile("Santos")
         Dim profile As Form1 = OpenProfile()
         Answer(Sub() profile.btnadd.PerformClick(), Yes)
         Type(profile.LastnameTextBox, "Cruz")
@@ -19,6 +20,7 @@ Public Class ProfileTests
         Assert.Equal("Filipino", Query("SELECT nationality FROM [sample profile] WHERE lastname = ?", "Cruz"))
         Assert.Equal("Maria", Query("SELECT guardian FROM [sample profile] WHERE lastname = ?", "Cruz"))
         Assert.Equal(Query("SELECT ID FROM [sample profile] WHERE lastname = ?", "Cruz").ToString(), profile.IDTextBox.Text)
+        Assert.Equal(2, profile.Sample_profileBindingSource.Count)
     End Sub
 
     <Fact>
@@ -111,13 +113,15 @@ Public Class ProfileTests
     End Sub
 
     <Fact>
-    Public Sub SaveDataOnTheToolbarWritesAnEdit()
+    Public Sub SaveDataOnTheToolbarWritesANewRecordAndKeepsTheOthers()
         AddProfile("Cruz")
         Dim profile As Form1 = OpenProfile()
-        profile.btnedit.PerformClick()
+        Answer(Sub() profile.btnadd.PerformClick(), Yes)
         profile.LastnameTextBox.Select()
         profile.LastnameTextBox.Text = "Santos"
         profile.Sample_profileBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(1L, CountProfiles("Santos"))
+        Assert.Equal(2, profile.Sample_profileBindingSource.Count)
+        Assert.Equal("Santos", profile.LastnameTextBox.Text)
     End Sub
 End Class
