@@ -6,7 +6,13 @@ Public Class Form7
         If MsgBox("Back up database, are you sure?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Back Up") = MsgBoxResult.Yes Then
             ' Overwrites any earlier backup on that drive. The relative source resolves against
             ' the current directory; drive text must end in "\".
-            My.Computer.FileSystem.CopyFile("sample_activity.mdb", cbselect1.Text + "sample_activitybackup.mdb", True)
+            ' A drive that is missing or not ready fails the copy: say so, as the program would
+            ' otherwise end.
+            Try
+                My.Computer.FileSystem.CopyFile("sample_activity.mdb", cbselect1.Text + "sample_activitybackup.mdb", True)
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Back Up")
+            End Try
         End If
 
     End Sub

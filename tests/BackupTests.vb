@@ -19,11 +19,13 @@ Public Class BackupTests
     End Sub
 
     <Fact>
-    Public Sub BackUpWritesTheBackupToTheTypedFolder()
+    Public Sub BackUpWritesTheBackupToTheTypedFolderOrSaysWhyNot()
         Directory.CreateDirectory(Drive)
         AddProfile("Cruz")
         BackUp()
         Assert.Equal(File.ReadAllBytes("sample_activity.mdb"), File.ReadAllBytes(Drive & "sample_activitybackup.mdb"))
+        Forms.Form7.cbselect1.Text = "/proc/backup/"
+        Assert.Equal({"Back Up", "Back Up"}, Answer(Sub() Forms.Form7.btnbackup.PerformClick(), Yes, Ok))
     End Sub
 
     <Fact>
