@@ -106,8 +106,6 @@ Public Class Form1
             Dim saved As Object = Me.Sample_profileBindingSource.Current?("ID")
             Me.Sample_profileTableAdapter.Fill(Me.Sample_activityDataSet.sample_profile)
             Me.Sample_profileBindingSource.Position = Me.Sample_profileBindingSource.Find("ID", saved)
-            ' Show the ID that the database gave a new row: the boxes do not pick it up by themselves.
-            Me.Sample_profileBindingSource.ResetBindings(False)
             disabledcontrol()
         End If
     End Sub
