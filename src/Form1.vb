@@ -72,12 +72,12 @@ Public Class Form1
         disabledcontrol()
     End Sub
     
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnext.Click
+    Private Sub btnnext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnext.Click
         Me.Sample_profileBindingSource.MoveNext()
     End Sub
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnprev.Click
+    Private Sub btnprev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnprev.Click
         Me.Sample_profileBindingSource.MovePrevious()
     End Sub
 
