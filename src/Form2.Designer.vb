@@ -25,8 +25,8 @@ Partial Class Form2
         Me.components = New System.ComponentModel.Container
         Me.btnok = New System.Windows.Forms.Button
         Me.btncancl = New System.Windows.Forms.Button
-        Me.btnuser = New System.Windows.Forms.Label
-        Me.btnpass = New System.Windows.Forms.Label
+        Me.lbluser = New System.Windows.Forms.Label
+        Me.lblpass = New System.Windows.Forms.Label
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.Sample_activityDataSet = New sample_activity.sample_activityDataSet
         Me.UserTableAdapter = New sample_activity.sample_activityDataSetTableAdapters.userTableAdapter
@@ -60,29 +60,29 @@ Partial Class Form2
         Me.btncancl.Text = "Cancel"
         Me.btncancl.UseVisualStyleBackColor = False
         '
-        'btnuser
+        'lbluser
         '
-        Me.btnuser.AutoSize = True
-        Me.btnuser.BackColor = System.Drawing.Color.White
-        Me.btnuser.Font = New System.Drawing.Font("Papyrus", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnuser.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.btnuser.Location = New System.Drawing.Point(47, 62)
-        Me.btnuser.Name = "btnuser"
-        Me.btnuser.Size = New System.Drawing.Size(84, 21)
-        Me.btnuser.TabIndex = 2
-        Me.btnuser.Text = "Username:"
+        Me.lbluser.AutoSize = True
+        Me.lbluser.BackColor = System.Drawing.Color.White
+        Me.lbluser.Font = New System.Drawing.Font("Papyrus", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbluser.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lbluser.Location = New System.Drawing.Point(47, 62)
+        Me.lbluser.Name = "lbluser"
+        Me.lbluser.Size = New System.Drawing.Size(84, 21)
+        Me.lbluser.TabIndex = 2
+        Me.lbluser.Text = "Username:"
         '
-        'btnpass
+        'lblpass
         '
-        Me.btnpass.AutoSize = True
-        Me.btnpass.BackColor = System.Drawing.Color.White
-        Me.btnpass.Font = New System.Drawing.Font("Papyrus", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnpass.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.btnpass.Location = New System.Drawing.Point(47, 116)
-        Me.btnpass.Name = "btnpass"
-        Me.btnpass.Size = New System.Drawing.Size(75, 21)
-        Me.btnpass.TabIndex = 3
-        Me.btnpass.Text = "Password"
+        Me.lblpass.AutoSize = True
+        Me.lblpass.BackColor = System.Drawing.Color.White
+        Me.lblpass.Font = New System.Drawing.Font("Papyrus", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblpass.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lblpass.Location = New System.Drawing.Point(47, 116)
+        Me.lblpass.Name = "lblpass"
+        Me.lblpass.Size = New System.Drawing.Size(75, 21)
+        Me.lblpass.TabIndex = 3
+        Me.lblpass.Text = "Password"
         '
         'BindingSource1
         '
@@ -128,8 +128,8 @@ Partial Class Form2
         Me.ClientSize = New System.Drawing.Size(356, 334)
         Me.Controls.Add(Me.txtpassword)
         Me.Controls.Add(Me.txtusername)
-        Me.Controls.Add(Me.btnpass)
-        Me.Controls.Add(Me.btnuser)
+        Me.Controls.Add(Me.lblpass)
+        Me.Controls.Add(Me.lbluser)
         Me.Controls.Add(Me.btncancl)
         Me.Controls.Add(Me.btnok)
         Me.Name = "Form2"
@@ -143,8 +143,8 @@ Partial Class Form2
     End Sub
     Friend WithEvents btnok As System.Windows.Forms.Button
     Friend WithEvents btncancl As System.Windows.Forms.Button
-    Friend WithEvents btnuser As System.Windows.Forms.Label
-    Friend WithEvents btnpass As System.Windows.Forms.Label
+    Friend WithEvents lbluser As System.Windows.Forms.Label
+    Friend WithEvents lblpass As System.Windows.Forms.Label
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents Sample_activityDataSet As sample_activity.sample_activityDataSet
     Friend WithEvents UserTableAdapter As sample_activity.sample_activityDataSetTableAdapters.userTableAdapter
