@@ -1,7 +1,4 @@
 Imports System.Windows.Forms
-Imports sample_activity.Form4
-Imports System.Data.SqlClient
-Imports sample_activity.Datamodule
 Public Class Form5
     Public bAccess As Boolean
 
