@@ -48,9 +48,7 @@ Public Class Form5
     End Sub
 
     Private Sub btnadd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnadd1.Click
-        Dim answer As DialogResult
-        answer = MsgBox("Add new Record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ADD")
-        If answer = Windows.Forms.DialogResult.Yes Then
+        If MsgBox("Add new Record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ADD") = MsgBoxResult.Yes Then
             Me.Sample_activityDataSet.Clear()
             Me.UserBindingSource.AddNew()
             enableduser()
@@ -60,9 +58,7 @@ Public Class Form5
     End Sub
 
     Private Sub btnsave1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave1.Click
-        Dim answer As DialogResult
-        answer = MsgBox("Save Records,are you sure?", MsgBoxStyle.YesNo, "SAVE")
-        If answer = Windows.Forms.DialogResult.Yes Then
+        If MsgBox("Save Records,are you sure?", MsgBoxStyle.YesNo, "SAVE") = MsgBoxResult.Yes Then
             Me.UserBindingSource.EndEdit()
             Me.UserTableAdapter.Update(Me.Sample_activityDataSet.user)
             ' ADD cleared the other rows: reload them all, and stay on the saved row.
@@ -79,9 +75,7 @@ Public Class Form5
     End Sub
 
     Private Sub btncancel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel1.Click
-        Dim answer As DialogResult
-        answer = MsgBox("CANCEL CURRENT OPERATION?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "CANCEL")
-        If answer = Windows.Forms.DialogResult.Yes Then
+        If MsgBox("CANCEL CURRENT OPERATION?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "CANCEL") = MsgBoxResult.Yes Then
             Me.UserBindingSource.CancelEdit()
             Me.UserTableAdapter.Fill(Me.Sample_activityDataSet.user)
             disableduser()
@@ -93,10 +87,8 @@ Public Class Form5
     End Sub
 
     Private Sub btndelete1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete1.Click
-        Dim answer As DialogResult
-        answer = MsgBox("Delete this current Record,are you sure?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "DELETE")
         ' With no account, Position is -1 and there is nothing to delete.
-        If answer = Windows.Forms.DialogResult.Yes AndAlso UserBindingSource.Position() >= 0 Then
+        If MsgBox("Delete this current Record,are you sure?", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "DELETE") = MsgBoxResult.Yes AndAlso UserBindingSource.Position() >= 0 Then
             Me.UserBindingSource.RemoveAt(UserBindingSource.Position())
             Me.UserTableAdapter.Update(Me.Sample_activityDataSet.user)
             MsgBox("Data Succesfully Deleted!", MsgBoxStyle.Information, "DELETE OK")
